@@ -1,0 +1,4 @@
+Partial Class JLCII
+    Inherits System.Windows.Forms.Form
+
+End Class

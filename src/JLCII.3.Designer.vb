@@ -1,0 +1,52 @@
+Partial Class JLCII
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ExtTempSensors As System.Windows.Forms.ComboBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents AlarmLines As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Telemetry As System.Windows.Forms.ComboBox
+    Friend WithEvents Telemetry_CC As System.Windows.Forms.ComboBox
+    Friend WithEvents Telemetry_Jbase As System.Windows.Forms.ComboBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents SubDevices As System.Windows.Forms.ComboBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents K43text As System.Windows.Forms.RichTextBox
+    Friend WithEvents K42text As System.Windows.Forms.RichTextBox
+    Friend WithEvents COMtext As System.Windows.Forms.RichTextBox
+    Friend WithEvents K41text As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents extRPMaffecting As System.Windows.Forms.CheckBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents MPXubat As System.Windows.Forms.ComboBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents MPXimot As System.Windows.Forms.ComboBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents MPXtpa As System.Windows.Forms.ComboBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents MPXrpmu As System.Windows.Forms.ComboBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents MPXerpm As System.Windows.Forms.ComboBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents MPXibec As System.Windows.Forms.ComboBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents MPXubec As System.Windows.Forms.ComboBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents MPXcapa As System.Windows.Forms.ComboBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,56 @@
+Partial Class JLCII
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents FTDIbaudrate As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents MPXt5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents MPXt4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents MPXt3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents MPXt2 As System.Windows.Forms.ComboBox
+    Friend WithEvents MPXt1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents MPXTHR As System.Windows.Forms.ComboBox
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents MPXrpmM As System.Windows.Forms.ComboBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents MPXPWM As System.Windows.Forms.ComboBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents warning19k2 As System.Windows.Forms.Button
+    Friend WithEvents Alarmsused As System.Windows.Forms.Button
+    Friend WithEvents tempsensorsused As System.Windows.Forms.Button
+    Friend WithEvents rpmsensorused As System.Windows.Forms.Button
+    Friend WithEvents subdevused As System.Windows.Forms.Button
+    Friend WithEvents COMused As System.Windows.Forms.Button
+    Friend WithEvents Alinetype As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents jlogselector As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents JLog1Tx As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents ImotCal As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class JLCII
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Maingear As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Poles As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents LOGmode As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents SYSmode As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Baudrate As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents SaveCFG As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Pinion As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Reset As System.Windows.Forms.CheckBox
+    Friend WithEvents line As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents helpbox As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents LogStop As System.Windows.Forms.CheckBox
+    Friend WithEvents ReadFile As System.Windows.Forms.Button
+    Friend WithEvents Generate As System.Windows.Forms.Button
+    Friend WithEvents DE As System.Windows.Forms.Button
+    Friend WithEvents EN As System.Windows.Forms.Button
+    Friend WithEvents DEbutton As System.Windows.Forms.RadioButton
+    Friend WithEvents ENbutton As System.Windows.Forms.RadioButton
+    Friend WithEvents ReadCFG As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents HPW As System.Windows.Forms.CheckBox
+    Friend WithEvents R1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents R01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents R001 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents HZR001 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents HZR01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents gearbutton As System.Windows.Forms.CheckBox
+    Friend WithEvents ratiobutton As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents SWversion As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+End Class

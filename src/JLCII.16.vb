@@ -91,7 +91,7 @@ Partial Public Class JLCII
             End If
             ' no more adapter possible
         Else
-            If Not (tempsensor = "Voltage" And alarmlin = 0 And rpmSENSOR.Value = 0) Or tempsensor = "Voltage" Or tempsensor = "Volt+digiTmp" Then JLog25_Adaptor()
+            If Not (tempsensor = "Voltage" And alarmlin = 0 And rpmSENSOR.Value = 0) Or tempsensor = "Voltage" Or tempsensor = "Volt+digiTmp" Then SolleTix25_Adaptor()
         End If
     End Sub
 
@@ -104,7 +104,7 @@ Partial Public Class JLCII
             End If
             ' no more adapter possible
         Else
-            If Not (tempsensor = "Voltage" And alarmlin = 0 And rpmSENSOR.Value = 0) Or tempsensor = "Voltage" Or tempsensor = "Volt+digiTmp" Then JLog25_Adaptor()
+            If Not (tempsensor = "Voltage" And alarmlin = 0 And rpmSENSOR.Value = 0) Or tempsensor = "Voltage" Or tempsensor = "Volt+digiTmp" Then SolleTix25_Adaptor()
         End If
     End Sub
 

@@ -111,7 +111,7 @@ Partial Public Class JLCII
                 ' The message only warns. The branch still forces JTsel to the 2.6 type and sets
                 ' CT 111 regardless of the current JT.
                 If (JT = 2 Or JT = 5) Then MsgBox("AC-3X nur mit JLog2.6!" & vbLf & vbCr & "--------------------------" & vbLf & vbCr & "AC-3X with JLog2.6 only!", , )
-                JTsel.Text = "JLog2.6"
+                JTsel.Text = "SolleTix2.6"
                 JLog2select.Text = "      AC-3X JETI-EX /pw"
                 Sdescriptor.Text = "eheli-tuning AC-3X FBL system with JETI EX telemetry"
                 Telemetry.Text = "JETI EX"
@@ -280,7 +280,7 @@ Partial Public Class JLCII
 
             Case "      AC-3X HoTTv4"
                 If (JT = 2 Or JT = 5) Then MsgBox("AC-3X nur mit JLog2.6!" & vbLf & vbCr & "--------------------------" & vbLf & vbCr & "AC-3X with JLog2.6 only!", , )
-                JTsel.Text = "JLog2.6"
+                JTsel.Text = "SolleTix2.6"
                 JLog2select.Text = "      AC-3X HoTTv4"
                 Sdescriptor.Text = "eheli-tuning AC-3X FBL system with HoTTv4 telemetry"
                 Telemetry_reduced.Text = "HoTTv4"
@@ -411,7 +411,7 @@ Partial Public Class JLCII
                 End Select
             Case "      AC-3X Futaba(S.BUS2)"
                 If (JT = 2 Or JT = 5) Then MsgBox("AC-3X nur mit JLog2.6!" & vbLf & vbCr & "--------------------------" & vbLf & vbCr & "AC-3X with JLog2.6 only!", , )
-                JTsel.Text = "JLog2.6"
+                JTsel.Text = "SolleTix2.6"
                 JLog2select.Text = "      AC-3X Futaba(S.BUS2)"
                 Sdescriptor.Text = "eheli-tuning AC-3X FBL system with Futaba(S.BUS2) telemetry"
                 telemetry_JTX.Text = "S.BUS2"
@@ -538,7 +538,7 @@ Partial Public Class JLCII
                 End Select
             Case "      AC-3X HiTec"
                 If (JT = 2 Or JT = 5) Then MsgBox("AC-3X nur mit JLog2.6!" & vbLf & vbCr & "--------------------------" & vbLf & vbCr & "AC-3X with JLog2.6 only!", , )
-                JTsel.Text = "JLog2.6"
+                JTsel.Text = "SolleTix2.6"
                 JLog2select.Text = "      AC-3X HiTec"
                 Sdescriptor.Text = "eheli-tuning AC-3X FBL system with HiTec telemetry"
                 telemetryHoTT.Text = "HiTec"
@@ -670,7 +670,7 @@ Partial Public Class JLCII
                 End Select
             Case "      AC-3X SPEKTRUM,JETIv1,Unidisplay"
                 If (JT = 2 Or JT = 5) Then MsgBox("AC-3X nur mit JLog2.6!" & vbLf & vbCr & "--------------------------" & vbLf & vbCr & "AC-3X with JLog2.6 only!", , )
-                JTsel.Text = "JLog2.6"
+                JTsel.Text = "SolleTix2.6"
                 JLog2select.Text = "      AC-3X SPEKTRUM,JETIv1,Unidisplay"
                 Sdescriptor.Text = "eheli-tuning AC-3X FBL system with SPEKTRUM telemetry" & vbCrLf & "Also supported: Unidisplay, JETI v1, OpenFormat live stream"
                 Telemetry_reduced3.Text = "SPEKTRUM"
@@ -799,7 +799,7 @@ Partial Public Class JLCII
                 End Select
             Case "      AC-3X JR,MPX,Unidisplay"
                 If (JT = 2 Or JT = 5) Then MsgBox("AC-3X nur mit JLog2.6!" & vbLf & vbCr & "--------------------------" & vbLf & vbCr & "AC-3X with JLog2.6 only!", , )
-                JTsel.Text = "JLog2.6"
+                JTsel.Text = "SolleTix2.6"
                 JLog2select.Text = "      AC-3X JR,MPX,Unidisplay"
                 Sdescriptor.Text = "eheli-tuning AC-3X FBL system with JR telemetry" & vbCrLf & "Also supported: Unidisplay, JETI v1, OpenFormat live stream"
                 telemetry_JR.Text = "JR"
@@ -925,7 +925,7 @@ Partial Public Class JLCII
 
             Case "      AC-3X FrSky S.Port"
                 If (JT = 2 Or JT = 5) Then MsgBox("AC-3X nur mit JLog2.6!" & vbLf & vbCr & "--------------------------" & vbLf & vbCr & "AC-3X with JLog2.6 only!", , )
-                JTsel.Text = "JLog2.6"
+                JTsel.Text = "SolleTix2.6"
                 JLog2select.Text = "      AC-3X FrSky S.Port"
                 Sdescriptor.Text = "eheli-tuning AC-3X FBL system with FrSky S.Port telemetry"
                 telemetry_FR.Text = "FrSky S.Port"

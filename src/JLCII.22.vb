@@ -38,7 +38,7 @@ Partial Public Class JLCII
         If JTsel.Text = "SolleTix2.5" Then JT = 5
         If JTsel.Text = "SolleTix2.6" Then JT = 6
         ' A new variant invalidates earlier choices, so the dependent selection is cleared first.
-        SolleTix2select.Text = "none selected"
+        JLog2select.Text = "none selected"
         ' Only the combo that matches the platinum flag is checked. The other keeps whatever it
         ' holds.
         If Not platinum Then
@@ -97,7 +97,7 @@ Partial Public Class JLCII
         If language = "EN" Then helpbox.Text = "JETI MEZON BEC or opto"
     End Sub
 
-    Private Sub PictureBoxSolleTix2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxSolleTix2.Click
+    Private Sub PictureBoxSolleTix2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxJLog2.Click
         ' The size must be captured before the form is resized below, or the full-screen size
         ' would be stored instead.
         MeW = Me.Width

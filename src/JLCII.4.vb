@@ -523,6 +523,8 @@ Partial Public Class JLCII
             R01.Enabled = False
             R001.Enabled = False
             gearbutton.Checked = True
+        Else
+            started = True
         End If
         showline()
 

@@ -8,14 +8,10 @@ Partial Class JLCII
     ''' </summary>
     Private Sub showline()
         Dim f(55) As Integer
-        Dim polecount As Integer = npoles
-        ' 99 marks a Poles entry that is no motor name; its text is then the pole count itself.
-        If polecount = 99 Then polecount = CInt(Val(Poles.Text))
-
         f(0) = baud
         f(1) = smodeline Or (smode And 1)
         f(2) = lmode Or If(mAhpw, 32, 0)
-        f(3) = polecount Or If(CVSena, 128, 0)
+        f(3) = npoles Or If(CVSena, 128, 0)
         If usegear Then
             f(4) = If(hzr01val = 0 And hzr001val = 0, 0, 1)
         Else

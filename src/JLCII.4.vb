@@ -466,7 +466,9 @@ Partial Public Class JLCII
 
     End Sub
 
-    Private Sub gearbutton_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gearbutton.CheckStateChanged
+    ' These four also handle CheckedChanged: Mono raises only that event when code sets Checked,
+    ' as readline does. Running twice on a click sets the same state again.
+    Private Sub gearbutton_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gearbutton.CheckStateChanged, gearbutton.CheckedChanged
         If selb4() Then Exit Sub
 
         ' CheckState is used as a Boolean: Checked and Indeterminate count as True. Gear mode and
@@ -499,7 +501,7 @@ Partial Public Class JLCII
 
     End Sub
 
-    Private Sub ratiobutton_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ratiobutton.CheckStateChanged
+    Private Sub ratiobutton_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ratiobutton.CheckStateChanged, ratiobutton.CheckedChanged
         If selb4() Then Exit Sub
 
         If ratiobutton.CheckState Then
@@ -523,14 +525,12 @@ Partial Public Class JLCII
             R01.Enabled = False
             R001.Enabled = False
             gearbutton.Checked = True
-        Else
-            started = True
         End If
         showline()
 
     End Sub
 
-    Private Sub LogStop_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogStop.CheckStateChanged
+    Private Sub LogStop_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogStop.CheckStateChanged, LogStop.CheckedChanged
         If selb4() Then Exit Sub
 
         ' setlogstop receives the numeric CheckState, not a Boolean.
@@ -547,7 +547,7 @@ Partial Public Class JLCII
 
     End Sub
 
-    Private Sub Reset_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reset.CheckStateChanged
+    Private Sub Reset_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reset.CheckStateChanged, Reset.CheckedChanged
         If selb4() Then Exit Sub
 
         ' logreset receives the numeric CheckState.

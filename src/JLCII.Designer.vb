@@ -2619,7 +2619,7 @@ Partial Class JLCII
         'Poles
         '
         Me.Poles.FormattingEnabled = True
-        Me.Poles.Items.AddRange(New Object() {"2", "4", "6", "8", "10", "12", "14", "16", " KIRA", " FUN", " KBM", " Align250SP", " Align400x", " Align450x", " Align500x", " Align600x", " Align650x", " HK2221", " HK3026-1600", " HK3026-1900", " TANGO", " A40", " A50 ET", " HK3026-1000", " HK3026-1210", " HK4015", " HK4020", " HK4025", " HK4035-xxx", " HK4225", " Align700M", " Align700MX", " PYRO", " HK3026-880", " HK3026-1400", " HKIII 4025", " HK4035-560"})
+        Me.Poles.Items.AddRange(New Object() {"2", "4", "6", "8", "10", "12", "14", "16", " KIRA", " FUN", " KBM", " Align250SP", " Align400x", " Align450x", " Align500x", " Align600x", " Align650x", " HK2221", " HK3026-1600", " HK3026-1900", " TANGO", " A40", " A50 ET", " HK3026-1000", " HK3026-1210", " HK4015", " HK4020", " HK4025", " HK4035-xxx", " HK4225", " Align700M", " Align700MX", " PYRO", " HK3026-880", " HK3026-1400", " HKIII 4025", " HK4035-560", " ORBIT 25-08", " ORBIT 30-12", " PYRO xxx", " PYRO 600-11", " PYRO 600-12", " PYRO 650", " PYRO 700", " KORA", " KORATOP", " PYRO 600-8", " PYRO 600-9", " DANCER"})
         Me.Poles.Location = New System.Drawing.Point(112, 246)
         Me.Poles.Name = "Poles"
         Me.Poles.Size = New System.Drawing.Size(140, 21)

@@ -1,0 +1,60 @@
+' Test helper: starts the form through its constructor and Load, and answers the modal dialogs
+' that the program raises (message boxes are closed, file dialogs get FilePath in their file name
+' box, the last plain ComboBox of Mono's dialog, or are cancelled).
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Friend Class FormDriver
+    Implements IDisposable
+
+    Public ReadOnly Form As JLCII
+    Public FilePath As String
+    Public Messages As Integer
+    Private ReadOnly answerer As New Timer With {.Interval = 50}
+
+    Public Sub New()
+        AddHandler answerer.Tick, AddressOf Answer
+        answerer.Start()
+        Form = New JLCII()
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    Private Sub Answer(sender As Object, e As EventArgs)
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If f Is Form OrElse Not f.Visible Then Continue For
+            Dim nameBox = AllControls(f).Where(Function(c) c.GetType() Is GetType(ComboBox)).LastOrDefault()
+            If nameBox Is Nothing OrElse FilePath Is Nothing Then
+                If nameBox Is Nothing Then Messages += 1
+                f.Close()
+            Else
+                nameBox.Text = FilePath
+                AllControls(f).OfType(Of Button)().First(Function(b) b.Text.Contains("Open") Or b.Text.Contains("Save")).PerformClick()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Chooses an entry of a list as the user does, so its handler runs.</summary>
+    Public Sub Choose(box As ComboBox, entry As String)
+        box.SelectedIndex = box.Items.IndexOf(entry)
+        Assert.Equal(entry, box.Text)
+    End Sub
+
+    ''' <summary>Field n of the line that the form shows.</summary>
+    Public Function Field(n As Integer) As Integer
+        Return CInt(Form.line.Text.Split(","c)(n))
+    End Function
+
+    Public Function Value(name As String) As Object
+        Return GetType(JLCII).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Form)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answerer.Stop()
+        Form.Close()
+        Form.Dispose()
+    End Sub
+End Class

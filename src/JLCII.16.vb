@@ -44,6 +44,51 @@ Partial Public Class JLCII
     End Sub
 
     ''' <summary>
+    ''' The other fifteen MPX lists, as MPXrpmM: the address ("-" is 16) goes into the list's value
+    ''' and its slot of mpxsensors, in readline's order (fields 30 to 44). An address that another
+    ''' slot holds is refused and the previous choice restored. readline sets the values itself.
+    ''' </summary>
+    Private Sub MPXaddress_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MPXubat.SelectedIndexChanged, MPXimot.SelectedIndexChanged, MPXrpmu.SelectedIndexChanged, MPXtpa.SelectedIndexChanged, MPXcapa.SelectedIndexChanged, MPXubec.SelectedIndexChanged, MPXibec.SelectedIndexChanged, MPXerpm.SelectedIndexChanged, MPXt1.SelectedIndexChanged, MPXt2.SelectedIndexChanged, MPXt3.SelectedIndexChanged, MPXt4.SelectedIndexChanged, MPXt5.SelectedIndexChanged, MPXTHR.SelectedIndexChanged, MPXPWM.SelectedIndexChanged
+        If selb4() Or ReadButtonPressed Then Exit Sub
+        Dim box As ComboBox = sender
+        Dim slot As Integer = Array.IndexOf(New ComboBox() {MPXubat, MPXimot, MPXrpmu, MPXtpa, MPXcapa, MPXubec, MPXibec, MPXerpm, MPXt1, MPXt2, MPXt3, MPXt4, MPXt5, MPXTHR, MPXPWM}, box)
+        Dim address As Integer = 16
+        If box.Text <> "-" Then address = CInt(box.Text)
+        If (COMuse = "MPX" And (address = 0 Or address = 1)) Then
+            MsgBox("Adressen 0 und 1 werden häufig vom Empfänger verwendet!" & vbLf & "Addresses 0 and 1 often used by the receiver!")
+        End If
+        For i As Integer = 0 To 15
+            If mpxsensors(i) <> 16 And i <> slot And mpxsensors(i) = address Then
+                ' Restoring the text re-enters here with the previous address, which is no clash.
+                If mpxsensors(slot) = 16 Then box.Text = "-" Else box.Text = mpxsensors(slot).ToString
+                If COMuse = "MPX" Then
+                    MsgBox("Sensoradressen müssen eindeutig sein. Wählen Sie eine andere Adresse!" & vbLf & "Sensor addresses have to be unique. Choose another address!")
+                End If
+                Exit Sub
+            End If
+        Next
+        mpxsensors(slot) = address
+        Select Case slot
+            Case 0 : mpxubatval = address
+            Case 1 : mpximotval = address
+            Case 2 : mpxrpmuval = address
+            Case 3 : mpxtpaval = address
+            Case 4 : mpxcapaval = address
+            Case 5 : mpxubecval = address
+            Case 6 : mpxibecval = address
+            Case 7 : mpxerpmval = address
+            Case 8 : mpxt1val = address
+            Case 9 : mpxt2val = address
+            Case 10 : mpxt3val = address
+            Case 11 : mpxt4val = address
+            Case 12 : mpxt5val = address
+            Case 13 : mpxthrval = address
+            Case 14 : mpxpwmval = address
+        End Select
+        showline()
+    End Sub
+
+    ''' <summary>
     ''' Turns the chosen baud rate into a code from 1 to 4 and merges it with the alarm line offset
     ''' into ftdispeed.
     ''' </summary>

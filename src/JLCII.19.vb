@@ -417,7 +417,7 @@ Partial Public Class JLCII
         Label105.BringToFront()
     End Sub
 
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
         MeW = Me.Width
         MeH = Me.Height
         Me.Width = Screen.PrimaryScreen.Bounds.Width
@@ -550,5 +550,57 @@ Partial Public Class JLCII
 
     End Sub
 
+
+    Private Sub Label11_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label11.MouseHover, Label11.MouseUp
+        If language = "DE" Then helpbox.Text = "Öffnet die JLog Home Page in JLC. ""X close"" oben rechts schließt sie wieder."
+        If language = "EN" Then helpbox.Text = "Opens the JLog home page in JLC. ""X close"" at the top right closes it again."
+    End Sub
+
+    ''' <summary>
+    ''' The choice in the visible telemetry list is the port's use, as in telemetryHoTT and
+    ''' readline's field 26. Code sets the texts of all lists; those changes are not a choice.
+    ''' </summary>
+    Private Sub Telemetry_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Telemetry.SelectedIndexChanged, Telemetry_CC.SelectedIndexChanged, Telemetry_Jbase.SelectedIndexChanged, Telemetry_reduced.SelectedIndexChanged, Telemetry_reduced_CC.SelectedIndexChanged, Telemetry_reduced2.SelectedIndexChanged, Telemetry_reduced3.SelectedIndexChanged, telemetry_JTX.SelectedIndexChanged, telemetry_JTX_CC.SelectedIndexChanged, telemetry_JR.SelectedIndexChanged, telemetry_JR_CC.SelectedIndexChanged, telemetry_FR.SelectedIndexChanged, telemetry_FR_CC.SelectedIndexChanged
+        Dim list As ComboBox = sender
+        If Not list.Visible Or list.Text = COMuse Then Exit Sub
+        COMuse = list.Text
+        COMsetever = COMuse
+        FTDIbaudrate.Enabled = (COMuse = "OF livestream" Or COMuse = "-")
+        For Each c As Control In New Control() {MPXubat, MPXimot, MPXrpmu, MPXtpa, MPXcapa, MPXubec, MPXibec, MPXTHR, MPXPWM, MPXrpmM, MPXerpm, MPXt1, MPXt2, MPXt3, MPXt4, MPXt5, _
+                                               Label63, Label64, Label66, Label65, Label70, Label69, Label73, Label68, Label80, Label82, Label81, Label67, Label79, Label75, Label78, Label77, Label76, Label72, Panel12, Panel13}
+            c.Visible = (COMuse = "MPX")
+            c.Enabled = (COMuse = "MPX")
+        Next
+        ' readline processes the whole line once it has read it.
+        If Not ReadButtonPressed Then ProcessHardwareConfig()
+    End Sub
+
+    Private Sub rpmPoles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rpmPoles.SelectedIndexChanged
+        If selb4() Then Exit Sub
+        rpmpolenumber = CInt(Val(rpmPoles.Text))
+        showline()
+    End Sub
+
+    Private Sub extRPMaffecting_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles extRPMaffecting.CheckedChanged
+        If selb4() Then Exit Sub
+        If extRPMaffecting.Checked Then LSextrpm = &H4 Else LSextrpm = 0
+        showline()
+    End Sub
+
+    Private Sub SubDevices_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubDevices.SelectedIndexChanged
+        showline()
+    End Sub
+
+    ''' <summary>
+    ''' The older selectors: a type offers its version list, a version offers the JLog2select list.
+    ''' </summary>
+    Private Sub Tselect_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tselect.SelectedIndexChanged
+        V1select.Visible = (Tselect.Text = "JLog1")
+        V2select.Visible = (Tselect.Text = "JLog2")
+    End Sub
+
+    Private Sub Vselect_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles V1select.SelectedIndexChanged, V2select.SelectedIndexChanged
+        JLog2select.Visible = True
+    End Sub
 
 End Class

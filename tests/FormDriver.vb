@@ -43,6 +43,11 @@ Friend Class FormDriver
         Assert.Equal(entry, box.Text)
     End Sub
 
+    ''' <summary>Clicks a control that has no PerformClick, such as a label.</summary>
+    Public Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Field n of the line that the form shows.</summary>
     Public Function Field(n As Integer) As Integer
         Return CInt(Form.line.Text.Split(","c)(n))

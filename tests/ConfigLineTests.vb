@@ -1,14 +1,9 @@
 Public Class ConfigLineTests
 
-    Private Shared Sub ChooseJiveJetiEx(d As FormDriver)
-        d.Choose(d.Form.JTsel, "SolleTix2.6")
-        d.Choose(d.Form.JLog2select, "JIVE JETI-EX /pw")
-    End Sub
-
     <Fact>
     Public Sub SettingsThroughHandlersGiveTheLine()
         Using d As New FormDriver()
-            ChooseJiveJetiEx(d)
+            d.ChooseCombination("SolleTix2.6", "JIVE JETI-EX /pw")
             d.Choose(d.Form.LOGmode, "(1) CSV")
             d.Choose(d.Form.Poles, " KIRA")
             d.Form.CapaLimit.Value = 40
@@ -26,7 +21,7 @@ Public Class ConfigLineTests
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "jlc" & Guid.NewGuid().ToString("N") & ".txt")
         Dim written As String
         Using d As New FormDriver()
-            ChooseJiveJetiEx(d)
+            d.ChooseCombination("SolleTix2.6", "JIVE JETI-EX /pw")
             d.Choose(d.Form.LOGmode, "(8) JLV")
             d.Choose(d.Form.Poles, "10")
             d.Form.CapaLimit.Value = 45

@@ -1,14 +1,9 @@
 Public Class EventTests
 
-    Private Shared Sub ChooseJiveJrMpx(d As FormDriver)
-        d.Choose(d.Form.JTsel, "SolleTix2.6")
-        d.Choose(d.Form.JLog2select, "JIVE JR,MPX,Unidisplay")
-    End Sub
-
     <Fact>
     Public Sub TelemetryChoiceBecomesThePortUse()
         Using d As New FormDriver()
-            ChooseJiveJrMpx(d)
+            d.ChooseCombination("SolleTix2.6", "JIVE JR,MPX,Unidisplay")
             Assert.True(d.Form.telemetry_JR.Visible)
             Assert.False(d.Form.MPXubat.Visible)
             d.Choose(d.Form.telemetry_JR, "MPX")
@@ -29,7 +24,7 @@ Public Class EventTests
     <Fact>
     Public Sub MpxAddressIsTakenAndADuplicateRefused()
         Using d As New FormDriver()
-            ChooseJiveJrMpx(d)
+            d.ChooseCombination("SolleTix2.6", "JIVE JR,MPX,Unidisplay")
             d.Choose(d.Form.telemetry_JR, "MPX")
             d.Choose(d.Form.MPXubat, "5")
             d.Choose(d.Form.MPXt3, "7")
@@ -48,8 +43,7 @@ Public Class EventTests
     <Fact>
     Public Sub RpmPolesAndExternalRpmStopChangeTheLine()
         Using d As New FormDriver()
-            d.Choose(d.Form.JTsel, "SolleTix2.6")
-            d.Choose(d.Form.JLog2select, "JIVE JETI-EX /pw")
+            d.ChooseCombination("SolleTix2.6", "JIVE JETI-EX /pw")
             d.Form.rpmSENSOR.Value = 1
             d.Form.rpmMot.Checked = True
             d.Form.rpmBL.Checked = True
@@ -66,8 +60,7 @@ Public Class EventTests
     <Fact>
     Public Sub SubDeviceTextIsFollowedByTheLine()
         Using d As New FormDriver()
-            d.Choose(d.Form.JTsel, "SolleTix2.6")
-            d.Choose(d.Form.JLog2select, "JIVE JETI-EX /pw")
+            d.ChooseCombination("SolleTix2.6", "JIVE JETI-EX /pw")
             d.Form.SubDevices.Text = "present"
             Assert.Equal(1, d.Field(25))
         End Using

@@ -43,6 +43,12 @@ Friend Class FormDriver
         Assert.Equal(entry, box.Text)
     End Sub
 
+    ''' <summary>Chooses a logger type and then one of its combinations.</summary>
+    Public Sub ChooseCombination(type As String, entry As String)
+        Choose(Form.JTsel, type)
+        Choose(Form.JLog2select, entry)
+    End Sub
+
     ''' <summary>Clicks a control that has no PerformClick, such as a label.</summary>
     Public Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})

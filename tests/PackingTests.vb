@@ -3,8 +3,7 @@ Public Class PackingTests
     <Fact>
     Public Sub SignedAndOptionBitsArePacked()
         Using d As New FormDriver()
-            d.Choose(d.Form.JTsel, "SolleTix2.6")
-            d.Choose(d.Form.JLog2select, "JIVE JETI-EX /pw")
+            d.ChooseCombination("SolleTix2.6", "JIVE JETI-EX /pw")
             d.Form.ImotCal.Value = -5
             Assert.Equal(138, d.Field(1))
             d.Form.ImotCal.Value = 5
@@ -26,8 +25,7 @@ Public Class PackingTests
     <Fact>
     Public Sub CombinationBitsArePacked()
         Using d As New FormDriver()
-            d.Choose(d.Form.JTsel, "SolleTix2.6")
-            d.Choose(d.Form.JLog2select, "       HiFei KKIIIpro JETI-EX /pw")
+            d.ChooseCombination("SolleTix2.6", "       HiFei KKIIIpro JETI-EX /pw")
             d.Form.mAhPreWarnButton.PerformClick()
             Assert.Equal(32, d.Field(2) And 32)
             Dim baudcode = d.Field(46)

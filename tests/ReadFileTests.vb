@@ -24,6 +24,8 @@ Public Class ReadFileTests
             Assert.Equal({9D, 5D, 7D, 30D, 36D, 40D, 80D, 25D}, {d.Form.R1.Value, d.Form.R01.Value, d.Form.R001.Value, d.Form.CapaLimit.Value, d.Form.VolLimit0.Value, d.Form.VolLimit1.Value, d.Form.tempPAlimit.Value, d.Form.MaxSpeed.Value})
             Assert.True(d.Form.LogStop.Checked And d.Form.ratiobutton.Checked)
             Assert.Equal(Settings, d.Form.line.Text)
+            ' The start notice and the SD card reminder; trying other entries shows nothing.
+            Assert.Equal(2, d.Messages)
         End Using
     End Sub
 

@@ -41,10 +41,9 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Public Property Location As Point
         Public Property Size As Size
         Public Property BorderColor As Color = SystemColors.WindowText
-        Public Property BorderWidth As Integer = 1
 
         Friend Overrides Sub Draw(g As Graphics)
-            Using pen As New Pen(BorderColor, BorderWidth)
+            Using pen As New Pen(BorderColor)
                 g.DrawRectangle(pen, New Rectangle(Location, Size))
             End Using
         End Sub

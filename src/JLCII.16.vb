@@ -67,7 +67,7 @@ Partial Public Class JLCII
                 Exit Sub
             End If
         Next
-        mpxsensors(slot) = address
+        ' showline copies the values into mpxsensors.
         Select Case slot
             Case 0 : mpxubatval = address
             Case 1 : mpximotval = address

@@ -18,7 +18,7 @@ Public Class ConfigLineTests
 
     <Fact>
     Public Sub GenerateWritesTheLineAndReadFileGivesItBack()
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "jlc" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim path = FormDriver.TempPath()
         Dim written As String
         Using d As New FormDriver()
             d.ChooseCombination("SolleTix2.6", "JIVE JETI-EX /pw")

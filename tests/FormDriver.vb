@@ -37,6 +37,11 @@ Friend Class FormDriver
         Next
     End Sub
 
+    ''' <summary>A new file name in the temporary folder.</summary>
+    Public Shared Function TempPath() As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), "jlc" & Guid.NewGuid().ToString("N") & ".txt")
+    End Function
+
     ''' <summary>Chooses an entry of a list as the user does, so its handler runs.</summary>
     Public Sub Choose(box As ComboBox, entry As String)
         box.SelectedIndex = box.Items.IndexOf(entry)

@@ -5,7 +5,7 @@ Public Class ReadFileTests
 
     ''' <summary>Reads the line through Read File and returns the driver for the checks.</summary>
     Private Shared Function Read(text As String) As FormDriver
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "jlc" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim path = FormDriver.TempPath()
         File.WriteAllText(path, text & vbCrLf)
         Dim d As New FormDriver() With {.FilePath = path}
         d.Form.ReadFile.PerformClick()

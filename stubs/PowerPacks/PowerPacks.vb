@@ -7,20 +7,9 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
     Public MustInherit Class Shape
         Private _visible As Boolean = True
-        Private _parent As ShapeContainer
+        Friend Container As ShapeContainer
 
         Public Property Name As String
-
-        Public Property Parent As ShapeContainer
-            Get
-                Return _parent
-            End Get
-            Set(value As ShapeContainer)
-                If _parent IsNot Nothing Then _parent.Shapes.Remove(Me)
-                _parent = value
-                If value IsNot Nothing AndAlso Not value.Shapes.Contains(Me) Then value.Shapes.Add(Me)
-            End Set
-        End Property
 
         Public Property Visible As Boolean
             Get
@@ -28,7 +17,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Get
             Set(value As Boolean)
                 _visible = value
-                If _parent IsNot Nothing Then _parent.Invalidate()
+                If Container IsNot Nothing Then Container.Invalidate()
             End Set
         End Property
 
@@ -60,18 +49,13 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Public Sub AddRange(shapes As Shape())
             For Each s In shapes
-                s.Parent = _owner
+                Add(s)
             Next
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As Shape)
             MyBase.InsertItem(index, item)
-            If item.Parent IsNot _owner Then item.Parent = _owner
-            _owner.Invalidate()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
+            item.Container = _owner
             _owner.Invalidate()
         End Sub
     End Class

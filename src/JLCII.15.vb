@@ -418,7 +418,7 @@ Partial Public Class JLCII
 
         If CT = 124 Or CT = 125 Then COMtext.Text = "K2-4: Castle Creations ESC throttle out, K2-3: Rx throttle in"
 
-        If CT = 121 Or CT = 122 Or CT = 172 Or CT = 126 Then
+        If CT = 121 Or CT = 122 Or CT = 123 Or CT = 126 Then
             K41text.Text = "Castle Creations ESC throttle out"
             K42text.Text = "Rx throttle in"
         End If
@@ -679,11 +679,11 @@ Partial Public Class JLCII
                                 If CVSena = False And HVBECena = True Then JETIexTextBox.Text = "                    [equipment id A]" & vbLf & "Base" & vbLf & "---------" & vbLf & "1 U battery nn.n V (main battery voltage)" & vbLf & "2 I motor   nnn.n A (motor current)" & vbLf & "3 RPMuni    nnnn rpm (rotor speed)" & vbLf & "4 mAh       nnnnn mAh (used capacity)" & vbLf & "5 Ubec      n.n V (BEC output voltage)" & vbLf & "6 Ibec      nn.n A (BEC output current)" & vbLf & "7 throttle  nnn % (0..100)" & vbLf & "8 PWM       nnn % (0..100)" & vbLf & "9 temp FET  nnn °C (temp power FETs)" & vbLf & vbLf & "+" & vbLf & vbLf & "Conf 0 (JLog-own sensors + RPMmot)" & vbLf & "-------------------------------------------------------------" & vbLf & "ADAPTIVE ASSIGNMENT" & vbLf & vbLf & "10 extTemp1 [-]nn.n °C (t-sensor 1/3)" & vbLf & "11 hvbecTemp nnn °C" & vbLf & "12 extRPM   nnnnn rpm" & vbLf & "13 Speed    nnn km/h (Pitot SM#2560)" & vbLf & "14 MaxSpd   nnn km/h (max speed)" & vbLf & "15 RPMmot   nnnnn rpm (motor rpm)"
                                 ' With both CVS and HV²BEC, value 15 depends on the sensors. It is
                                 ' RPMmot when there is no temperature sensor (or Pitot) and
-                                ' rpmSENSOR.Text is "-", extRPM when an rpm sensor is set, and
+                                ' rpmSENSOR is 0, extRPM when an rpm sensor is set, and
                                 ' extTemp1 when a temperature sensor is in use.
                                 If CVSena = True And HVBECena = True Then
-                                    If tempsensor = "-" Or tempsensor = "Pitot" Then
-                                        If rpmSENSOR.Text = "-" Then
+                                    If tempsensor = "none" Or tempsensor = "Pitot" Then
+                                        If rpmSENSOR.Value = 0 Then
                                             JETIexTextBox.Text = "                    [equipment id A]" & vbLf & "Base" & vbLf & "---------" & vbLf & "1 U battery nn.n V (main battery voltage)" & vbLf & "2 I motor   nnn.n A (motor current)" & vbLf & "3 RPMuni    nnnn rpm (rotor speed)" & vbLf & "4 mAh       nnnnn mAh (used capacity)" & vbLf & "5 Ubec      n.n V (BEC output voltage)" & vbLf & "6 Ibec      nn.n A (BEC output current)" & vbLf & "7 throttle  nnn % (0..100)" & vbLf & "8 PWM       nnn % (0..100)" & vbLf & "9 temp FET  nnn °C (temp power FETs)" & vbLf & vbLf & "+" & vbLf & vbLf & "Conf 0 (JLog-own sensors + RPMmot)" & vbLf & "-------------------------------------------------------------" & vbLf & "DOUBLE ADAPTIVE ASSIGNMENT" & vbLf & vbLf & "10 LCV      n.nnn V if pack recognized" & vbLf & " *  VoltPin1 nn.nn V if no pack" & vbLf & "11 hvbecTemp nnn °C" & vbLf & "12 LCN      nn if pack recognized" & vbLf & " *  VoltPin2 nn V if no pack" & vbLf & "13 Speed    nnn km/h (Pitot SM#2560)" & vbLf & "14 MaxSpd   nnn km/h (max speed)" & vbLf & "15 RPMmot   nnnnn rpm (motor rpm)"
                                         Else
                                             JETIexTextBox.Text = "                    [equipment id A]" & vbLf & "Base" & vbLf & "---------" & vbLf & "1 U battery nn.n V (main battery voltage)" & vbLf & "2 I motor   nnn.n A (motor current)" & vbLf & "3 RPMuni    nnnn rpm (rotor speed)" & vbLf & "4 mAh       nnnnn mAh (used capacity)" & vbLf & "5 Ubec      n.n V (BEC output voltage)" & vbLf & "6 Ibec      nn.n A (BEC output current)" & vbLf & "7 throttle  nnn % (0..100)" & vbLf & "8 PWM       nnn % (0..100)" & vbLf & "9 temp FET  nnn °C (temp power FETs)" & vbLf & vbLf & "+" & vbLf & vbLf & "Conf 0 (JLog-own sensors)" & vbLf & "-------------------------------------------------------------" & vbLf & "DOUBLE ADAPTIVE ASSIGNMENT" & vbLf & vbLf & "10 LCV      n.nnn V if pack recognized" & vbLf & " *  VoltPin1 nn.nn V if no pack" & vbLf & "11 hvbecTemp nnn °C" & vbLf & "12 LCN      nn if pack recognized" & vbLf & " *  VoltPin2 nn V if no pack" & vbLf & "13 Speed    nnn km/h (Pitot SM#2560)" & vbLf & "14 MaxSpd   nnn km/h (max speed)" & vbLf & "15 extRPM   nnnnn rpm"

@@ -73,8 +73,9 @@ Partial Public Class JLCII
         UbecDip.Enabled = True
         ClearAlarms.Enabled = True : ClearAlarms.Enabled = True : Label86.Visible = True
         ' pCT starts at 0, so branches that set no pCT, such as the two sensor entries at the end,
-        ' leave it at 0. Mopto and AC3 are likewise only turned on by the branches that need them.
-        pitotmsg = False : pCT = 0 : Mopto.Visible = False : AC3 = False
+        ' leave it at 0. Mopto, AC3 and platinum are likewise only turned on by the branches that
+        ' need them.
+        pitotmsg = False : pCT = 0 : Mopto.Visible = False : AC3 = False : platinum = False
 
         jlnr = JLog2select.Text
         Select Case jlnr
@@ -396,8 +397,8 @@ Partial Public Class JLCII
             Case "       HiFei KKIIIpro" & " Futaba(S.BUS2)"
                 JLog2select.Text = "       HiFei KKIIIpro" & " Futaba(S.BUS2)"
                 Sdescriptor.Text = "HiFei KingKong III Pro with Futaba(S.BUS2) telemetry"
-                Telemetry.Text = "JETI EX"
-                COMuse = "JETI EX"
+                telemetry_JTX.Text = "S.BUS2"
+                COMuse = "S.BUS2"
                 Select Case JT
                     Case 2
                         pCT = 193
@@ -1226,7 +1227,7 @@ Partial Public Class JLCII
                 Case 128
                     telemetry_FR_CC.Visible = True
             End Select
-            Label54.Visible = True : Label55.Visible = True : Telemetry.Visible = True
+            Label54.Visible = True : Label55.Visible = True
             AlarmLines.Visible = True : Alinetype.Visible = True
             UbecDip.Visible = True
             Label29.Visible = True

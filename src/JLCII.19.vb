@@ -209,7 +209,7 @@ Partial Public Class JLCII
             ' between the two pages only when one of the listed codes matches, and otherwise this
             ' line loads nothing.
             If CT = 116 Or CT = 126 Or CT = 46 Or CT = 56 Or CT = 86 Or pCT = 26 Or pCT = 36 Or CT = 146 Then If COMuse = "MPX" Then WebBrowser3.Url = New Uri("http://wiring-docs.example/solletix-in-funktion/telemetrie/multiplex-sensor-bus", UriKind.Absolute) Else WebBrowser3.Url = New Uri("http://wiring-docs.example/solletix-in-funktion/telemetrie/jr", UriKind.Absolute)
-            If CT = 108 Or CT = 128 Or CT = 48 Or CT = 58 Or CT = 88 Or pCT = 28 Or pCT = 38 Or CT = 148 Then WebBrowser3.Url = New Uri("http://wiring-docs.example/solletix-in-funktion/telemetrie/opentxfrsky-smartport", UriKind.Absolute)
+            If CT = 118 Or CT = 128 Or CT = 48 Or CT = 58 Or CT = 88 Or pCT = 28 Or pCT = 38 Or CT = 148 Then WebBrowser3.Url = New Uri("http://wiring-docs.example/solletix-in-funktion/telemetrie/opentxfrsky-smartport", UriKind.Absolute)
         Else : Beep() : Exit Sub
         End If
         MeW = Me.Width

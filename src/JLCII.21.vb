@@ -233,38 +233,43 @@ Partial Class JLCII
         ' was closed, including by Esc or the close box.
         MyForm.ShowDialog()
 
-        If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." Then
-            Dim NewTMV As Double = Convert.ToDouble(TMVcombo.Text)
-            ' The fields hold tenths, so the parsed text is scaled by 10: "3.7" gives 37. Text
-            ' that does not parse as a number raises an exception here, because the combo boxes
-            ' accept typed text.
-            TMV = NewTMV * 10
-        Else
-            ' With a decimal separator other than ".", the implicit string-to-Integer conversion
-            ' parses with the current culture. Where "." is the group separator, as in German,
-            ' "3.7" is read as 37, already in tenths.
-            TMV = TMVcombo.Text
-        End If
+        Try
+            If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." Then
+                Dim NewTMV As Double = Convert.ToDouble(TMVcombo.Text)
+                ' The fields hold tenths, so the parsed text is scaled by 10: "3.7" gives 37. Text
+                ' that does not parse as a number raises an exception here, because the combo boxes
+                ' accept typed text; the Catch below takes it.
+                TMV = NewTMV * 10
+            Else
+                ' With a decimal separator other than ".", the implicit string-to-Integer conversion
+                ' parses with the current culture. Where "." is the group separator, as in German,
+                ' "3.7" is read as 37, already in tenths.
+                TMV = TMVcombo.Text
+            End If
 
-        If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." Then
-            Dim NewCMV As Double = Convert.ToDouble(CMVcombo.Text)
-            CMV = NewCMV * 10
-        Else
-            CMV = CMVcombo.Text
-        End If
+            If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." Then
+                Dim NewCMV As Double = Convert.ToDouble(CMVcombo.Text)
+                CMV = NewCMV * 10
+            Else
+                CMV = CMVcombo.Text
+            End If
 
-        If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." Then
-            Dim NewOOB As Double = Convert.ToDouble(OOBcombo.Text)
-            OOB = NewOOB * 10
-        Else
-            OOB = OOBcombo.Text
-        End If
+            If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." Then
+                Dim NewOOB As Double = Convert.ToDouble(OOBcombo.Text)
+                OOB = NewOOB * 10
+            Else
+                OOB = OOBcombo.Text
+            End If
 
-        ' OOIRD is stored unscaled, and its implicit conversion raises an exception on non-numeric
-        ' text.
-        OOIRD = OOIRDcombo.Text
+            ' OOIRD is stored unscaled, and its implicit conversion raises an exception on non-numeric
+            ' text.
+            OOIRD = OOIRDcombo.Text
+        Catch ex As Exception When TypeOf ex Is FormatException Or TypeOf ex Is InvalidCastException Or TypeOf ex Is OverflowException
+            ' Text that is not a number keeps its field, and the fields after it, as they were.
+        End Try
+        MyForm.Dispose()
 
-        ' This runs only after all four fields have been updated from the dialog.
+        ' This runs only after the four fields have been taken from the dialog.
         showline()
     End Sub
 

@@ -190,10 +190,13 @@ Partial Public Class JLCII
                 warning19k2.BackColor = Color.LightGray
                 warning19k2.Visible = False
             End If
+            w19k2csaved = False
             ExtTempSensors.Enabled = True
             ExtTempSensors_reduced.Enabled = True
             ' Temperature input 1 and the voltage fields are available for analog sensors or for
-            ' the listed CT values. Inputs 3 to 5 are available only with digital sensors.
+            ' the listed CT values. Inputs 3 to 5 and the less-than box of input 2 are available only
+            ' with digital sensors. Input 2 itself is the HV²BEC limit; its greater-than box stays
+            ' locked as ProcessHardwareConfig leaves it.
             If ExtTempSensors.Text = "analog" Or CT = 1 Or CT = 23 Or CT = 16 Or CT = 6 Or CT = 8 Or CT = 180 Or CT = MD322V Then
                 ExtTemp1.Enabled = True
                 Voltage0.Enabled = True
@@ -209,6 +212,7 @@ Partial Public Class JLCII
             End If
 
             If ExtTempSensors.Text = "digital" Or ExtTempSensors_reduced.Text = "digital" Then
+                ET2lt.Enabled = True
                 ExtTemp3.Enabled = True
                 ET3gt.Enabled = True
                 ET3lt.Enabled = True
@@ -219,6 +223,7 @@ Partial Public Class JLCII
                 ET5gt.Enabled = True
                 ET5lt.Enabled = True
             End If
+            If HVBECena Then ExtTemp2.Enabled = True
 
             ' These GPS variants lock all telemetry selectors. Every other variant enables the
             ' first two. Telemetry_reduced2 is always disabled here.
@@ -233,9 +238,10 @@ Partial Public Class JLCII
             End If
             rpmSENSOR.Enabled = True
             ' The rpm options form a chain. extRPMaffecting and rpmMot need rpmSENSOR above 0,
-            ' rpmBL needs rpmMot checked, and rpmPoles needs rpmBL checked.
+            ' extRPMaffecting also log stop, rpmBL needs rpmMot checked, and rpmPoles needs rpmBL
+            ' checked.
             If rpmSENSOR.Value > 0 Then
-                extRPMaffecting.Enabled = True
+                If LogStop.Checked Then extRPMaffecting.Enabled = True
                 rpmMot.Enabled = True
             End If
             If rpmMot.Checked Then rpmBL.Enabled = True

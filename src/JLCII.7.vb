@@ -408,12 +408,10 @@ Partial Public Class JLCII
                             If BID = True Then
                                 SubDevices.Text = "BID"
                             Else
-                                If CInt(Val(tempstr)) = &H10 Or CInt(Val(tempstr)) = &H11 Then
-                                    SubDevices.Text = "HTS-SS"
-                                Else
-                                    SubDevices.Text = "none"
-                                End If
+                                SubDevices.Text = "none"
                             End If
+                        ElseIf CInt(Val(tempstr)) = &H10 Or CInt(Val(tempstr)) = &H11 Then
+                            SubDevices.Text = "HTS-SS"
                         Else
                             SubDevices.Text = "present"
                         End If
@@ -643,7 +641,7 @@ Partial Public Class JLCII
                             rpmBL.Checked = True
                             rpmpolenumber = rpmpolenumber - 128
                         End If
-                        If rpmpolenumber > 31 Then
+                        If rpmpolenumber > 63 Then
                             rpmMot.Checked = True
                             rpmpolenumber = rpmpolenumber - 64
                         End If

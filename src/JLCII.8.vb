@@ -140,7 +140,7 @@ Partial Public Class JLCII
                 fs.Close()
             End Using
 
-        Catch e As System.AccessViolationException
+        Catch e As Exception When TypeOf e Is IOException Or TypeOf e Is UnauthorizedAccessException
             MsgBox("Cannot write to " & confname)
         End Try
 
@@ -157,7 +157,7 @@ Partial Public Class JLCII
             MsgBox("Verbinden Sie die SD-Karte mit dem PC  |  Connect the SD card to the PC")
             popup = 1
         End If
-        ' didread is reset before the dialog, so a cancelled dialog leaves it False.
+        ' didread is reset before the dialog, so a cancelled dialog or a failed read leaves it False.
         didread = False
 
         Dim str As String = ""
@@ -196,8 +196,9 @@ Partial Public Class JLCII
 
                 End Using
 
-            Catch e As System.AccessViolationException
+            Catch e As Exception When TypeOf e Is IOException Or TypeOf e Is UnauthorizedAccessException
                 MsgBox("Cannot read from " & confname)
+                Exit Sub
             End Try
             didread = True
         End If

@@ -48,4 +48,29 @@ Public Class ConfigLineTests
         File.Delete(path)
     End Sub
 
+    <Fact>
+    Public Sub FileThatCannotBeWrittenOrReadIsReportedAndChangesNothing()
+        Dim path = FormDriver.TempPath()
+        File.WriteAllText(path, File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CONFIG.txt")))
+        Using d As New FormDriver()
+            d.ChooseCombination("SolleTix2.6", "JIVE JETI-EX /pw")
+            ' No file can be made below a plain file.
+            d.FilePath = IO.Path.Combine(path, "CONFIG.txt")
+            Dim messages = d.Messages
+            d.Form.Generate.PerformClick()
+            Assert.Equal(messages + 2, d.Messages)
+            d.FilePath = path
+            d.Form.ReadFile.PerformClick()
+            Assert.Equal("SolleTix2", d.Form.JTsel.Text)
+            ' A file held by another program can't be read; the line read before is not read again.
+            Using lock As New FileStream(path, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                messages = d.Messages
+                d.Form.ReadFile.PerformClick()
+            End Using
+            Assert.Equal(messages + 1, d.Messages)
+            Assert.Equal("-select-", d.Form.JTsel.Text)
+        End Using
+        File.Delete(path)
+    End Sub
+
 End Class

@@ -22,6 +22,41 @@ Public Class EventTests
     End Sub
 
     <Fact>
+    Public Sub CombinationGivesItsTelemetryAndPins()
+        Using d As New FormDriver()
+            d.ChooseCombination("SolleTix2.6", "       HiFei KKIIIpro Futaba(S.BUS2)")
+            Assert.Equal(6, d.Field(26))
+            Assert.True(d.Form.telemetry_JTX.Visible)
+            Assert.Equal("S.BUS2", d.Form.telemetry_JTX.Text)
+            d.Choose(d.Form.JLog2select, " Castle Creations ICE/EDGE Futaba(S.BUS2)")
+            Assert.Equal({"Castle Creations ESC throttle out", "Rx throttle in"}, {d.Form.K41text.Text, d.Form.K42text.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CvsPropertiesKeepTheirValuesWhenTextIsNoNumber()
+        Using d As New FormDriver()
+            d.ChooseCombination("SolleTix2.6", "JIVE JETI-EX /pw")
+            d.FilePath = "abc"
+            d.Choose(d.Form.DB2, "CVS16")
+            Assert.Equal({39, 43, 15, 20}, {d.Field(50), d.Field(51), d.Field(52), d.Field(53)})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReturnFromSerGivesBackTheHvBecLimit()
+        Using d As New FormDriver()
+            d.ChooseCombination("SolleTix2.6", "JIVE JETI-EX /pw")
+            d.Choose(d.Form.DB2, "HV²BEC")
+            Assert.True(d.Form.ExtTemp2.Visible And d.Form.ExtTemp2.Enabled)
+            d.Choose(d.Form.LOGmode, "(2) SER")
+            Assert.False(d.Form.ExtTemp2.Enabled)
+            d.Choose(d.Form.LOGmode, "(1) CSV")
+            Assert.True(d.Form.ExtTemp2.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MpxAddressIsTakenAndADuplicateRefused()
         Using d As New FormDriver()
             d.ChooseCombination("SolleTix2.6", "JIVE JR,MPX,Unidisplay")

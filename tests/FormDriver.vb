@@ -1,6 +1,7 @@
 ' Test helper: starts the form through its constructor and Load, and answers the modal dialogs
 ' that the program raises (message boxes are closed, file dialogs get FilePath in their file name
-' box, the last plain ComboBox of Mono's dialog, or are cancelled).
+' box, the last plain ComboBox of Mono's dialog, or are cancelled; other dialogs with lists get it
+' in their last list and are closed).
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Friend Class FormDriver
@@ -32,7 +33,8 @@ Friend Class FormDriver
                 f.Close()
             Else
                 nameBox.Text = FilePath
-                AllControls(f).OfType(Of Button)().First(Function(b) b.Text.Contains("Open") Or b.Text.Contains("Save")).PerformClick()
+                Dim answer = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Contains("Open") Or b.Text.Contains("Save"))
+                If answer Is Nothing Then f.Close() Else answer.PerformClick()
             End If
         Next
     End Sub

@@ -269,7 +269,7 @@ Partial Class JLCII
         End Try
         MyForm.Dispose()
 
-        ' This runs only after the four fields have been taken from the dialog.
+        ' This runs once the dialog's fields have been read back, also when one of them was no number.
         showline()
     End Sub
 

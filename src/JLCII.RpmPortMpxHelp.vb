@@ -133,12 +133,7 @@ Partial Public Class JLCII
         End If
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause decides which control a method serves, not the method name. This pair is
-    ''' wired to K43text and shows the K43 text. When renaming or rewiring, keep the Handles target
-    ''' and the pin named in both strings in step.
-    ''' </summary>
-    Private Sub K41text_Mousehover(sender As Object, e As EventArgs) Handles K43text.MouseHover
+    Private Sub K43text_Mousehover(sender As Object, e As EventArgs) Handles K43text.MouseHover
         If language = "DE" Then
             helpbox.Text = "Zeigt die Nutzung des Anschlusses K43 an."
         End If
@@ -147,7 +142,7 @@ Partial Public Class JLCII
         End If
     End Sub
 
-    Private Sub K41text_Mouseup(sender As Object, e As EventArgs) Handles K43text.MouseUp
+    Private Sub K43text_Mouseup(sender As Object, e As EventArgs) Handles K43text.MouseUp
         If language = "DE" Then
             helpbox.Text = "Zeigt die Nutzung des Anschlusses K43 an."
         End If
@@ -177,11 +172,7 @@ Partial Public Class JLCII
         End If
     End Sub
 
-    ''' <summary>
-    ''' This pair is wired to K41text and shows the K41 text, whatever the method name says. Edit
-    ''' the Handles clause and the strings together.
-    ''' </summary>
-    Private Sub K43text_Mousehover(sender As Object, e As EventArgs) Handles K41text.MouseHover
+    Private Sub K41text_Mousehover(sender As Object, e As EventArgs) Handles K41text.MouseHover
         If language = "DE" Then
             helpbox.Text = "Zeigt die Nutzung des Anschlusses K41 an."
         End If
@@ -190,7 +181,7 @@ Partial Public Class JLCII
         End If
     End Sub
 
-    Private Sub K43text_Mouseup(sender As Object, e As EventArgs) Handles K41text.MouseUp
+    Private Sub K41text_Mouseup(sender As Object, e As EventArgs) Handles K41text.MouseUp
         If language = "DE" Then
             helpbox.Text = "Zeigt die Nutzung des Anschlusses K41 an."
         End If

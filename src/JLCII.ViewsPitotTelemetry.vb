@@ -417,7 +417,7 @@ Partial Public Class JLCII
         Label105.BringToFront()
     End Sub
 
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
+    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
         MeW = Me.Width
         MeH = Me.Height
         Me.Width = Screen.PrimaryScreen.Bounds.Width

@@ -234,9 +234,7 @@ Partial Public Class JLCII
                         pCT = 0
                         CT = 99
                     Case 5
-                        ' For JT 5 pCT is taken from MD322V instead of a fixed code, while JT 6
-                        ' uses 51.
-                        pCT = MD322V
+                        pCT = 101
                         CT = 51
                     Case 6
                         pCT = 51

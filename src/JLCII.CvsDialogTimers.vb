@@ -109,7 +109,7 @@ Partial Class JLCII
         OOBcombo.Items.AddRange(New Object() {"0.5", "1.0", "1.5", "2.0", "2.5", "3.0", "3.5", "4.0", "4.5", "5.0", "5.5", "6.0", "6.5", "7.0", "7.5", "8.0", "8.5", "9.0", "9.5", "10.0"})
         ' OOB is kept in 5..100 so the text stays within "0.5".."10.0". Example: 15 rounds to 2,
         ' is corrected to 1, and shows "1.5".
-        If OOB > MD322 Then OOB = MD322
+        If OOB > 100 Then OOB = 100
         If OOB < 5 Then OOB = 5
         Dim NNNNOOB As Integer = OOB / 10
         If NNNNOOB * 10 > OOB Then NNNNOOB -= 1

@@ -197,7 +197,7 @@ Partial Public Class JLCII
             ' the listed CT values. Inputs 3 to 5 and the less-than box of input 2 are available only
             ' with digital sensors. Input 2 itself is the HV²BEC limit; its greater-than box stays
             ' locked as ProcessHardwareConfig leaves it.
-            If ExtTempSensors.Text = "analog" Or CT = 1 Or CT = 23 Or CT = 16 Or CT = 6 Or CT = 8 Or CT = 180 Or CT = MD322V Then
+            If ExtTempSensors.Text = "analog" Or CT = 1 Or CT = 23 Or CT = 16 Or CT = 6 Or CT = 8 Or CT = 180 Or CT = 101 Then
                 ExtTemp1.Enabled = True
                 Voltage0.Enabled = True
                 Voltage00.Enabled = True

@@ -320,14 +320,14 @@ Partial Public Class JLCII
         End If
         ' The file value counts hundredths of a volt above 2.25 V. After the clamps it is never
         ' negative. Example: 3.20 V gives 3 * 100 + 20 - 225 = 95, and 3.50 V gives 125.
-        Dim LCV As Integer = v0 * MD322 + v00 - 225           '-225
+        Dim LCV As Integer = v0 * 100 + v00 - 225           '-225
         ' The / operator divides as Double and CInt rounds to the nearest integer, so 95 / 100 =
         ' 0.95 becomes 1. The next line turns that into the floor, 0.
-        Dim divPartFile As Integer = CInt(LCV / MD322)
-        If (divPartFile * MD322 > LCV) Then divPartFile = divPartFile - 1
-        Dim modPartFile As Integer = LCV - divPartFile * MD322
-        If divPartFile * MD322 + modPartFile > LCV Then modPartFile = modPartFile - 5
-        cellFile = divPartFile * MD322 + modPartFile
+        Dim divPartFile As Integer = CInt(LCV / 100)
+        If (divPartFile * 100 > LCV) Then divPartFile = divPartFile - 1
+        Dim modPartFile As Integer = LCV - divPartFile * 100
+        If divPartFile * 100 + modPartFile > LCV Then modPartFile = modPartFile - 5
+        cellFile = divPartFile * 100 + modPartFile
         ' extt1 and cellFile carry the same value, 95 for 3.20 V.
         extt1 = cellFile
         showline()
@@ -355,12 +355,12 @@ Partial Public Class JLCII
             Voltage0.Value = v0
             Voltage00.Value = v00
         End If
-        Dim LCV As Integer = v0 * MD322 + v00 - 225     '-225
-        Dim divPartFile As Integer = CInt(LCV / MD322)
-        If (divPartFile * MD322 > LCV) Then divPartFile = divPartFile - 1
-        Dim modPartFile As Integer = LCV - divPartFile * MD322
-        If divPartFile * MD322 + modPartFile > LCV Then modPartFile = modPartFile - 5
-        cellFile = divPartFile * MD322 + modPartFile
+        Dim LCV As Integer = v0 * 100 + v00 - 225     '-225
+        Dim divPartFile As Integer = CInt(LCV / 100)
+        If (divPartFile * 100 > LCV) Then divPartFile = divPartFile - 1
+        Dim modPartFile As Integer = LCV - divPartFile * 100
+        If divPartFile * 100 + modPartFile > LCV Then modPartFile = modPartFile - 5
+        cellFile = divPartFile * 100 + modPartFile
         extt1 = cellFile
         showline()
         Handle_ClearAlarms()

@@ -67,10 +67,10 @@ Partial Public Class JLCII
                         End If
                     ' Bits 1 to 6 of the masked value are the magnitude of the motor current
                     ' calibration, and bit 7 is its sign. Example: 138 gives (138 And 126) >> 1 =
-                    ' 5, negative, so -5. This assumes the mask in JBTL keeps bit 7.
+                    ' 5, negative, so -5. The mask 254 drops only bit 0.
                     Case 1 ' Systemmode
                         smode = Val(tempstr)
-                        smodeline = smode And JBTL
+                        smodeline = smode And 254
                         If smodeline > 127 Then
                             ImotCalVal = (-1) * ((smodeline And 126) >> 1)
                         Else
@@ -316,9 +316,9 @@ Partial Public Class JLCII
                         ExtTemp1.Value = CInt(Val(tempstr))
                         temp1 = ExtTemp1.Value + 225
                         temp2 = temp1 / 100
-                        If (temp2 * MD322) > (ExtTemp1.Value + 225) Then temp2 = temp2 - 1
-                        temp3 = (ExtTemp1.Value + 225) - (temp2 * MD322)
-                        If (temp2 * MD322 + temp3) > (ExtTemp1.Value + 225) Then temp3 = temp3 - 1
+                        If (temp2 * 100) > (ExtTemp1.Value + 225) Then temp2 = temp2 - 1
+                        temp3 = (ExtTemp1.Value + 225) - (temp2 * 100)
+                        If (temp2 * 100 + temp3) > (ExtTemp1.Value + 225) Then temp3 = temp3 - 1
                         Voltage0.Text = temp2.ToString
                         Voltage00.Text = temp3.ToString
                     Case 18 ' BaseTemp1

@@ -25,12 +25,12 @@ Partial Class JLCII
         ' Values above 39 are shown as 3.9. There is no lower clamp, so values below 20 give text
         ' that is not in the list.
         If TMV > 39 Then TMV = 39
-        Dim NNNNTMV As Integer = TMV / 10
+        Dim TMVwhole As Integer = TMV / 10
         ' This also covers halves such as 35 / 10 = 3.5, which rounds to 4. The correction turns
         ' it into 3, so the text shows "3.5".
-        If NNNNTMV * 10 > TMV Then NNNNTMV -= 1
-        Dim NNNTMV As Integer = TMV - (NNNNTMV * 10)
-        TMVcombo.Text = NNNNTMV.ToString + "." + NNNTMV.ToString
+        If TMVwhole * 10 > TMV Then TMVwhole -= 1
+        Dim TMVtenth As Integer = TMV - (TMVwhole * 10)
+        TMVcombo.Text = TMVwhole.ToString + "." + TMVtenth.ToString
         'First Block, TMV unit
         Dim TMVunit As New Label
         TMVunit.Text = ("V")
@@ -49,11 +49,11 @@ Partial Class JLCII
         If language = "EN" Then TMVdescription.Text = _
         "Before JLog for the first time indicates current flow to CVS16: Required minimum voltage of each cell."
 
-        Dim SignatureLine1 As New Panel
-        SignatureLine1.Location = New Point(TMVlabel.Left, TMVlabel.Height + TMVcombo.Height + TMVcombo.Top + TMVdescription.Height + 3 - 18)
-        SignatureLine1.Width = 182
-        SignatureLine1.Height = 1
-        SignatureLine1.BackColor = Color.Black
+        Dim SeparatorLine1 As New Panel
+        SeparatorLine1.Location = New Point(TMVlabel.Left, TMVlabel.Height + TMVcombo.Height + TMVcombo.Top + TMVdescription.Height + 3 - 18)
+        SeparatorLine1.Width = 182
+        SeparatorLine1.Height = 1
+        SeparatorLine1.BackColor = Color.Black
 
         'Second Block, CMV label
         Dim CMVlabel As New Label
@@ -61,7 +61,7 @@ Partial Class JLCII
         CMVlabel.Width = 200
         ' Each block starts 10 pixels below the previous separator line, so the blocks stack in
         ' the order they are built.
-        CMVlabel.Location = New Point(10, (SignatureLine1.Top + SignatureLine1.Height + 10))
+        CMVlabel.Location = New Point(10, (SeparatorLine1.Top + SeparatorLine1.Height + 10))
         'Second Block, CMV Combobox
         Dim CMVcombo As New ComboBox
         CMVcombo.Location = New Point(CMVlabel.Left + 60, CMVlabel.Height + CMVlabel.Top - 5)
@@ -70,10 +70,10 @@ Partial Class JLCII
         ' Values above 44 are shown as 4.4. The split into volts and tenths works the same way as
         ' in the TMV block.
         If CMV > 44 Then CMV = 44
-        Dim NNNNCMV As Integer = CMV / 10
-        If NNNNCMV * 10 > CMV Then NNNNCMV -= 1
-        Dim NNNCMV As Integer = CMV - (NNNNCMV * 10)
-        CMVcombo.Text = NNNNCMV.ToString + "." + NNNCMV.ToString
+        Dim CMVwhole As Integer = CMV / 10
+        If CMVwhole * 10 > CMV Then CMVwhole -= 1
+        Dim CMVtenth As Integer = CMV - (CMVwhole * 10)
+        CMVcombo.Text = CMVwhole.ToString + "." + CMVtenth.ToString
 
         'Second Block, CMV unit
         Dim CMVunit As New Label
@@ -92,16 +92,16 @@ Partial Class JLCII
         If language = "EN" Then CMVdescription.Text = _
         "Maximum voltage (V) that a cell can have. Used by CVS16 to detect a cell pack."
 
-        Dim SignatureLine2 As New Panel
-        SignatureLine2.Location = New Point(CMVlabel.Left, CMVlabel.Height + CMVcombo.Height + CMVcombo.Top + CMVdescription.Height + 3 - 18)
-        SignatureLine2.Width = 182
-        SignatureLine2.Height = 1
-        SignatureLine2.BackColor = Color.Black
+        Dim SeparatorLine2 As New Panel
+        SeparatorLine2.Location = New Point(CMVlabel.Left, CMVlabel.Height + CMVcombo.Height + CMVcombo.Top + CMVdescription.Height + 3 - 18)
+        SeparatorLine2.Width = 182
+        SeparatorLine2.Height = 1
+        SeparatorLine2.BackColor = Color.Black
         'Third Block, OOB label
         Dim OOBlabel As New Label
         OOBlabel.Text = ("Out Of Balance threshold (OOB)")
         OOBlabel.Width = 200
-        OOBlabel.Location = New Point(10, (SignatureLine2.Top + SignatureLine2.Height + 10))
+        OOBlabel.Location = New Point(10, (SeparatorLine2.Top + SeparatorLine2.Height + 10))
         'Third Block, OOB Combobox
         Dim OOBcombo As New ComboBox
         OOBcombo.Location = New Point(OOBlabel.Left + 60, OOBlabel.Height + OOBlabel.Top - 5)
@@ -111,11 +111,11 @@ Partial Class JLCII
         ' is corrected to 1, and shows "1.5".
         If OOB > 100 Then OOB = 100
         If OOB < 5 Then OOB = 5
-        Dim NNNNOOB As Integer = OOB / 10
-        If NNNNOOB * 10 > OOB Then NNNNOOB -= 1
-        Dim NNNOOB As Integer = OOB - (NNNNOOB * 10)
+        Dim OOBwhole As Integer = OOB / 10
+        If OOBwhole * 10 > OOB Then OOBwhole -= 1
+        Dim OOBtenth As Integer = OOB - (OOBwhole * 10)
 
-        OOBcombo.Text = NNNNOOB.ToString + "." + NNNOOB.ToString
+        OOBcombo.Text = OOBwhole.ToString + "." + OOBtenth.ToString
         'Third Block, OOB unit
         Dim OOBunit As New Label
         OOBunit.Text = ("%")
@@ -133,17 +133,17 @@ Partial Class JLCII
         If language = "EN" Then OOBdescription.Text = _
         "Deviation (%) of a cell from the average cell voltage, from which it is considered as off-balance."
 
-        Dim SignatureLine3 As New Panel
-        SignatureLine3.Location = New Point(OOBlabel.Left, OOBlabel.Height + OOBcombo.Height + OOBcombo.Top + OOBdescription.Height + 3 - 18)
-        SignatureLine3.Width = 182
-        SignatureLine3.Height = 1
-        SignatureLine3.BackColor = Color.Black
+        Dim SeparatorLine3 As New Panel
+        SeparatorLine3.Location = New Point(OOBlabel.Left, OOBlabel.Height + OOBcombo.Height + OOBcombo.Top + OOBdescription.Height + 3 - 18)
+        SeparatorLine3.Width = 182
+        SeparatorLine3.Height = 1
+        SeparatorLine3.BackColor = Color.Black
         'ForthBlock, OOIRD label
         Dim OOIRDlabel As New Label
         OOIRDlabel.Text = ("Outside Of the average Inner Resistance Dynamics (OOIRD)")
         OOIRDlabel.Width = 200
         OOIRDlabel.Height = 37
-        OOIRDlabel.Location = New Point(10, (SignatureLine3.Top + SignatureLine3.Height + 10))
+        OOIRDlabel.Location = New Point(10, (SeparatorLine3.Top + SeparatorLine3.Height + 10))
         'ForthBlock, OOIRD Combobox
         Dim OOIRDcombo As New ComboBox
         OOIRDcombo.Location = New Point(OOIRDlabel.Left + 60, OOIRDlabel.Height + OOIRDlabel.Top - 5)
@@ -183,17 +183,17 @@ Partial Class JLCII
         MyForm.Controls.Add(TMVcombo)
         MyForm.Controls.Add(TMVdescription)
         MyForm.Controls.Add(TMVunit)
-        MyForm.Controls.Add(SignatureLine1)
+        MyForm.Controls.Add(SeparatorLine1)
         MyForm.Controls.Add(CMVlabel)
         MyForm.Controls.Add(CMVcombo)
         MyForm.Controls.Add(CMVdescription)
         MyForm.Controls.Add(CMVunit)
-        MyForm.Controls.Add(SignatureLine2)
+        MyForm.Controls.Add(SeparatorLine2)
         MyForm.Controls.Add(OOBlabel)
         MyForm.Controls.Add(OOBcombo)
         MyForm.Controls.Add(OOBdescription)
         MyForm.Controls.Add(OOBunit)
-        MyForm.Controls.Add(SignatureLine3)
+        MyForm.Controls.Add(SeparatorLine3)
         MyForm.Controls.Add(OOIRDlabel)
         MyForm.Controls.Add(OOIRDcombo)
         MyForm.Controls.Add(OOIRDunit)
@@ -204,18 +204,18 @@ Partial Class JLCII
         TMVcombo.BringToFront()
         TMVdescription.BringToFront()
 
-        SignatureLine1.BringToFront()
+        SeparatorLine1.BringToFront()
 
         CMVcombo.BringToFront()
         CMVdescription.BringToFront()
 
-        SignatureLine2.BringToFront()
+        SeparatorLine2.BringToFront()
 
         OOBcombo.BringToFront()
         OOBunit.BringToFront()
         OOBdescription.BringToFront()
 
-        SignatureLine3.BringToFront()
+        SeparatorLine3.BringToFront()
 
         OOIRDcombo.BringToFront()
         OOIRDunit.BringToFront()
@@ -235,11 +235,10 @@ Partial Class JLCII
 
         Try
             If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." Then
-                Dim NewTMV As Double = Convert.ToDouble(TMVcombo.Text)
                 ' The fields hold tenths, so the parsed text is scaled by 10: "3.7" gives 37. Text
                 ' that does not parse as a number raises an exception here, because the combo boxes
                 ' accept typed text; the Catch below takes it.
-                TMV = NewTMV * 10
+                TMV = Convert.ToDouble(TMVcombo.Text) * 10
             Else
                 ' With a decimal separator other than ".", the implicit string-to-Integer conversion
                 ' parses with the current culture. Where "." is the group separator, as in German,
@@ -248,15 +247,13 @@ Partial Class JLCII
             End If
 
             If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." Then
-                Dim NewCMV As Double = Convert.ToDouble(CMVcombo.Text)
-                CMV = NewCMV * 10
+                CMV = Convert.ToDouble(CMVcombo.Text) * 10
             Else
                 CMV = CMVcombo.Text
             End If
 
             If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." Then
-                Dim NewOOB As Double = Convert.ToDouble(OOBcombo.Text)
-                OOB = NewOOB * 10
+                OOB = Convert.ToDouble(OOBcombo.Text) * 10
             Else
                 OOB = OOBcombo.Text
             End If

@@ -33,11 +33,11 @@ Partial Public Class JLCII
         If didread = False Then Exit Sub
         recognize_jlogtype()
 
-        Dim banana As Integer
+        Dim charpos As Integer
         Dim jumper As Boolean
         Dim serial As Boolean
         Dim HZRval As Integer
-        Dim lsensors1, lsensors2, lsensors3, lsensors1a As Integer
+        Dim lsensors1, lsensors2 As Integer
         Dim temp1, temp2, temp3 As Integer
         Dim comval As Integer
         serial = False
@@ -48,8 +48,8 @@ Partial Public Class JLCII
         ' Characters are collected into tempstr until a comma, and the buffered text is then
         ' handled as field linecount. cleartempstr empties the buffer before the next field
         ' starts.
-        For banana = 0 To n
-            If conflineRead.Chars(banana) = "," Then
+        For charpos = 0 To n
+            If conflineRead.Chars(charpos) = "," Then
                 tempcounter = 0
                 Select Case linecount
                     ' 9600 always shows JIVE. 38400 shows CMT only for jlogtype 999, and every
@@ -233,18 +233,15 @@ Partial Public Class JLCII
 
                     ' Bits 0 to 2 are option flags: 1 log stop, 2 HPW, 4 external rpm. Bits 4 to 6
                     ' hold the baud correction magnitude and bit 7 its sign. Example: &HB0 gives
-                    ' 48 / 16 = 3, negated to -3. lsensors3 keeps the unsigned magnitude.
+                    ' 48 / 16 = 3, negated to -3.
                     Case 10 ' Zusatzoptionen
                         lsensors1 = CInt(Val(tempstr)) And 7
                         lsensors2 = CInt(Val(tempstr)) And 240
                         If (CInt(Val(tempstr)) And &HF0) >= 128 Then lsensors2 = lsensors2 - 128
                         lsensors2 = lsensors2 / 16
-                        lsensors3 = lsensors2
                         If (CInt(Val(tempstr)) And &HF0) >= 128 Then lsensors2 = lsensors2 * -1
                         BaudrateCorr.Value = lsensors2
-                        lsensors1a = 0
-                        lsensors1a = lsensors1
-                        If lsensors1a And 2 Then
+                        If lsensors1 And 2 Then
                             HPW.Checked = True
                         Else
                             HPW.Checked = False
@@ -253,7 +250,7 @@ Partial Public Class JLCII
                         ' the external rpm option is left alone, and only flag combinations 0 to 3
                         ' change LogStop.
                         If Not (jlogtype = &H7C Or jlogtype = &H7F Or jlogtype = &H4FE Or jlogtype = &H3E7) Then
-                            If lsensors1a And 4 Then
+                            If lsensors1 And 4 Then
                                 extRPMaffecting.Checked = True
                                 LSextrpm = &H4
                             Else
@@ -263,15 +260,15 @@ Partial Public Class JLCII
                             ' Combinations 5 and 6 match neither list, so LogStop keeps its
                             ' previous state for them. Nothing in this method sets
                             ' extRPMaffecting.Enabled back to True.
-                            If lsensors1a = 1 Or lsensors1a = 3 Or lsensors1a = 7 Then LogStop.Checked = True
-                            If lsensors1a = 0 Or lsensors1a = 2 Or lsensors1a = 4 Then
+                            If lsensors1 = 1 Or lsensors1 = 3 Or lsensors1 = 7 Then LogStop.Checked = True
+                            If lsensors1 = 0 Or lsensors1 = 2 Or lsensors1 = 4 Then
                                 LogStop.Checked = False
                                 extRPMaffecting.Checked = False
                                 extRPMaffecting.Enabled = False
                             End If
                         Else
-                            If lsensors1a = 1 Or lsensors1a = 3 Then LogStop.Checked = True
-                            If lsensors1a = 0 Or lsensors1a = 2 Then LogStop.Checked = False
+                            If lsensors1 = 1 Or lsensors1 = 3 Then LogStop.Checked = True
+                            If lsensors1 = 0 Or lsensors1 = 2 Then LogStop.Checked = False
                         End If
 
                         ' Recomputed from CT on every read, so a value from a previous device does
@@ -1096,7 +1093,7 @@ Partial Public Class JLCII
                 linecount += 1
                 cleartempstr()
             Else
-                tempstr(tempcounter) = conflineRead.Chars(banana)
+                tempstr(tempcounter) = conflineRead.Chars(charpos)
                 tempcounter += 1
             End If
 

@@ -7,9 +7,6 @@ Partial Public Class JLCII
 
     Private Sub JLTS()
 
-        Dim cgreen As Drawing.Color
-
-
     End Sub
 
     Private Sub jbchandler()

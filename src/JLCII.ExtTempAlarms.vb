@@ -106,8 +106,8 @@ Partial Public Class JLCII
         extt1 = ExtTemp1.Value
         ' Assigning ExtTemp1.Value raises ValueChanged again with -2 or 0. Neither test matches on
         ' that pass, so the recursion stops after one level.
-        If (extt1 = -1 And (ExtTempSensors.Text = "digital" Or jlogtype = &H5B0E Or jlogtype = &H5B0F) And last_et1 <> -2) Then extt1 = -2 : ExtTemp1.Value = -2
-        If (extt1 = -1 And (ExtTempSensors.Text = "digital" Or jlogtype = &H5B0E Or jlogtype = &H5B0F) And last_et1 = -2) Then extt1 = 0 : ExtTemp1.Value = 0
+        If (extt1 = -1 And (ExtTempSensors.Text = "digital" Or jlogtype = 23310 Or jlogtype = 23311) And last_et1 <> -2) Then extt1 = -2 : ExtTemp1.Value = -2
+        If (extt1 = -1 And (ExtTempSensors.Text = "digital" Or jlogtype = 23310 Or jlogtype = 23311) And last_et1 = -2) Then extt1 = 0 : ExtTemp1.Value = 0
         ' Must run after the -1 correction. Storing the raw -1 would make the next change look
         ' like a step from -1, and the skip would pick the wrong direction.
         last_et1 = extt1

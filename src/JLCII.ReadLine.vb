@@ -100,7 +100,7 @@ Partial Public Class JLCII
                         End If
                         ' Pre-warning is allowed only for these CT codes. On any other hardware
                         ' type it is forced off even when bit 5 is set.
-                        If Not (CT = &H3C Or CT = &H47 Or CT = &HA0 Or CT = &HAB Or CT = &H5A Or CT = &H5B Or CT = &HD3 Or CT = &HC9 Or CT = &HBF Or CT = &HDD Or CT = &HE7 Or CT = &HF1) Then
+                        If Not (CT = 60 Or CT = 71 Or CT = 160 Or CT = 171 Or CT = 90 Or CT = 91 Or CT = 211 Or CT = 201 Or CT = 191 Or CT = 221 Or CT = 231 Or CT = 241) Then
                             mAhpw = 0
                             mAhPreWarnButton.BackColor = Color.Teal
                             Label26.Text = "CapMax"
@@ -246,10 +246,9 @@ Partial Public Class JLCII
                         Else
                             HPW.Checked = False
                         End If
-                        ' &H3E7 is 999, the same jlogtype tested elsewhere. On these four types
-                        ' the external rpm option is left alone, and only flag combinations 0 to 3
-                        ' change LogStop.
-                        If Not (jlogtype = &H7C Or jlogtype = &H7F Or jlogtype = &H4FE Or jlogtype = &H3E7) Then
+                        ' On these four types the external rpm option is left alone, and only flag
+                        ' combinations 0 to 3 change LogStop.
+                        If Not (jlogtype = 124 Or jlogtype = 127 Or jlogtype = 1278 Or jlogtype = 999) Then
                             If lsensors1 And 4 Then
                                 extRPMaffecting.Checked = True
                                 LSextrpm = &H4
@@ -274,7 +273,7 @@ Partial Public Class JLCII
                         ' Recomputed from CT on every read, so a value from a previous device does
                         ' not carry over.
                         hottdetected = False
-                        If CT = &H70 Or CT = &H71 Or CT = &H7A Or CT = &H7B Or CT = &H2A Or CT = &H2B Or CT = &H34 Or CT = &H35 Or CT = &HD4 Or CT = &HCA Or CT = &HC0 Or CT = &HDE Or CT = &HE8 Or CT = &HF2 Then hottdetected = True
+                        If CT = 112 Or CT = 113 Or CT = 122 Or CT = 123 Or CT = 42 Or CT = 43 Or CT = 52 Or CT = 53 Or CT = 212 Or CT = 202 Or CT = 192 Or CT = 222 Or CT = 232 Or CT = 242 Then hottdetected = True
 
                     ' Any nonzero value checks Reset.
                     Case 11 ' recon_threshold
@@ -514,7 +513,7 @@ Partial Public Class JLCII
                             telemetry_FR_CC.Text = "OF livestream"
                             COMuse = "OF livestream"
                         End If
-                        If comval = 1 And (CT = &H73 Or CT = &H2D Or CT = &H37 Or CT = &H74 Or CT = &H7E Or CT = &H2E Or CT = &H38 Or CT = &H76 Or CT = &H80 Or CT = &H30 Or CT = &H3A Or CT = &H26 Or CT = &HD7 Or CT = &HD8 Or CT = &HDA Or CT = &HCD Or CT = &HCE Or CT = &HD0 Or CT = &H69 Or CT = &H6A Or CT = &H6C Or CT = &HE4 Or CT = &HEE Or CT = &HF8) Then
+                        If comval = 1 And (CT = 115 Or CT = 45 Or CT = 55 Or CT = 116 Or CT = 126 Or CT = 46 Or CT = 56 Or CT = 118 Or CT = 128 Or CT = 48 Or CT = 58 Or CT = 38 Or CT = 215 Or CT = 216 Or CT = 218 Or CT = 205 Or CT = 206 Or CT = 208 Or CT = 105 Or CT = 106 Or CT = 108 Or CT = 228 Or CT = 238 Or CT = 248) Then
                             telemetryHoTT.Text = "JETI v1"
                             Telemetry_reduced.Text = "JETI v1"
                             Telemetry_reduced_CC.Text = "JETI v1"
@@ -530,14 +529,14 @@ Partial Public Class JLCII
                             telemetry_FR_CC.Text = "JETI v1"
                             COMuse = "JETI v1"
                         End If
-                        If comval = 1 And (CT = &H6F Or CT = &H79 Or CT = &H29 Or CT = &H33 Or CT = &H1F Or CT = &HD3 Or CT = &HC9 Or CT = &HBF Or CT = &HDD Or CT = &HE7 Or CT = &HF1) Then
+                        If comval = 1 And (CT = 111 Or CT = 121 Or CT = 41 Or CT = 51 Or CT = 31 Or CT = 211 Or CT = 201 Or CT = 191 Or CT = 221 Or CT = 231 Or CT = 241) Then
                             Telemetry.Text = "JETI EX"
                             Telemetry_CC.Text = "JETI EX"
                             COMuse = "JETI EX"
                         End If
                         ' Resetting the address labels here is only temporary, because fields 30
                         ' to 45 arrive later and fill them again.
-                        If comval = 2 And (CT = &H74 Or CT = &H7E Or CT = &H2E Or CT = &H38 Or CT = &H76 Or CT = &H80 Or CT = &H30 Or CT = &H3A Or CT = &H26 Or CT = &HD8 Or CT = &HCE Or CT = &HC4 Or CT = &HDA Or CT = &HD0 Or CT = &HC6 Or CT = &HE4 Or CT = &HEE Or CT = &HF8 Or CT = &HF6) Then
+                        If comval = 2 And (CT = 116 Or CT = 126 Or CT = 46 Or CT = 56 Or CT = 118 Or CT = 128 Or CT = 48 Or CT = 58 Or CT = 38 Or CT = 216 Or CT = 206 Or CT = 196 Or CT = 218 Or CT = 208 Or CT = 198 Or CT = 228 Or CT = 238 Or CT = 248 Or CT = 246) Then
                             telemetryHoTT.Text = "MPX"
                             Telemetry_reduced.Text = "MPX"
                             Telemetry_reduced_CC.Text = "MPX"
@@ -566,7 +565,7 @@ Partial Public Class JLCII
                             MPXt4.Text = "-"
                             MPXt5.Text = "-"
                         End If
-                        If comval = 3 And (CT = &H73 Or CT = &H2D Or CT = &H37 Or CT = &H74 Or CT = &H7E Or CT = &H2E Or CT = &H38 Or CT = &H76 Or CT = &H80 Or CT = &H30 Or CT = &H3A Or CT = &H26 Or CT = &HD7 Or CT = &HD8 Or CT = &HDA Or CT = &HCD Or CT = &HCE Or CT = &H6C Or CT = &HC3 Or CT = &HC4 Or CT = &HC6 Or CT = &HE4 Or CT = &HEE Or CT = &HF8) Then
+                        If comval = 3 And (CT = 115 Or CT = 45 Or CT = 55 Or CT = 116 Or CT = 126 Or CT = 46 Or CT = 56 Or CT = 118 Or CT = 128 Or CT = 48 Or CT = 58 Or CT = 38 Or CT = 215 Or CT = 216 Or CT = 218 Or CT = 205 Or CT = 206 Or CT = 108 Or CT = 195 Or CT = 196 Or CT = 198 Or CT = 228 Or CT = 238 Or CT = 248) Then
                             telemetryHoTT.Text = "Unidisplay"
                             Telemetry_reduced.Text = "Unidisplay"
                             Telemetry_reduced_CC.Text = "Unidisplay"
@@ -582,26 +581,26 @@ Partial Public Class JLCII
                             telemetry_FR_CC.Text = "Unidisplay"
                             COMuse = "Unidisplay"
                         End If
-                        If comval = 5 And (CT = &H70 Or CT = &H7A Or CT = &H2A Or CT = &H34 Or CT = &H20 Or CT = &HD4 Or CT = &HCA Or CT = &HC0 Or CT = &HDE Or CT = &HE8 Or CT = &HF2) Then
+                        If comval = 5 And (CT = 112 Or CT = 122 Or CT = 42 Or CT = 52 Or CT = 32 Or CT = 212 Or CT = 202 Or CT = 192 Or CT = 222 Or CT = 232 Or CT = 242) Then
                             telemetryHoTT.Text = "HoTTv4"
                             Telemetry_reduced.Text = "HoTTv4"
                             Telemetry_reduced_CC.Text = "HoTTv4"
                             COMuse = "HoTTv4"
                         End If
-                        If comval = 6 And (CT = &H71 Or CT = &H7B Or CT = &H2B Or CT = &H35 Or CT = &H21 Or CT = &HD5 Or CT = &HCB Or CT = &HC1 Or CT = &HDF Or CT = &HE9 Or CT = &HF3) Then
+                        If comval = 6 And (CT = 113 Or CT = 123 Or CT = 43 Or CT = 53 Or CT = 33 Or CT = 213 Or CT = 203 Or CT = 193 Or CT = 223 Or CT = 233 Or CT = 243) Then
                             telemetryHoTT.Text = "S.BUS2"
                             telemetry_JTX.Text = "S.BUS2"
                             telemetry_JTX_CC.Text = "S.BUS2"
                             COMuse = "S.BUS2"
                         End If
 
-                        If comval = 7 And (CT = &H74 Or CT = &H7E Or CT = &H2E Or CT = &H38 Or CT = &H24 Or CT = &HD8 Or CT = &HCE Or CT = &HC4 Or CT = &HE2 Or CT = &HEC Or CT = &HF6) Then
+                        If comval = 7 And (CT = 116 Or CT = 126 Or CT = 46 Or CT = 56 Or CT = 36 Or CT = 216 Or CT = 206 Or CT = 196 Or CT = 226 Or CT = 236 Or CT = 246) Then
                             telemetryHoTT.Text = "JR"
                             telemetry_JR.Text = "JR"
                             telemetry_JR_CC.Text = "JR"
                             COMuse = "JR"
                         End If
-                        If comval = 8 And (CT = &H76 Or CT = &H80 Or CT = &H30 Or CT = &H3A Or CT = &H26 Or CT = &HDA Or CT = &HD0 Or CT = &HC6 Or CT = &HE4 Or CT = &HEE Or CT = &HF8) Then
+                        If comval = 8 And (CT = 118 Or CT = 128 Or CT = 48 Or CT = 58 Or CT = 38 Or CT = 218 Or CT = 208 Or CT = 198 Or CT = 228 Or CT = 238 Or CT = 248) Then
                             telemetryHoTT.Text = "FrSky S.Port"
                             telemetry_FR.Text = "FrSky S.Port"
                             telemetry_FR_CC.Text = "FrSky S.Port"
@@ -1116,7 +1115,7 @@ Partial Public Class JLCII
         showline()
 
 
-        If hottdetected Or CT = &HD2 Or CT = &H23 Then
+        If hottdetected Or CT = 210 Or CT = 35 Then
         Else
         End If
 

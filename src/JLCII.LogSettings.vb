@@ -9,12 +9,12 @@ Partial Public Class JLCII
         ' not called. The other handlers below follow the same rule.
         If selb4() Then Exit Sub
 
-        Dim dd As String
-        dd = LOGmode.Text
+        Dim logmodeval As String
+        logmodeval = LOGmode.Text
         ' lmode keeps its previous value if the text matches none of the four entries.
-        If dd = "(0) OF/LV" Then lmode = 0
-        If dd = "(1) CSV" Then lmode = 1
-        If dd = "(2) SER" Then
+        If logmodeval = "(0) OF/LV" Then lmode = 0
+        If logmodeval = "(1) CSV" Then lmode = 1
+        If logmodeval = "(2) SER" Then
             Alinetype.Enabled = False
             lmode = 2
             AlarmLines.Value = 0 ' bypass the questions
@@ -130,7 +130,7 @@ Partial Public Class JLCII
             MPXt5.Enabled = False
 
         End If
-        If dd = "(8) JLV" Then lmode = 8
+        If logmodeval = "(8) JLV" Then lmode = 8
 
         ' This re-enables the controls that SER mode disabled. Some controls are enabled only when
         ' their own preconditions hold, so returning from SER does not blindly enable everything.
@@ -303,49 +303,49 @@ Partial Public Class JLCII
             ' 99 marks "no motor name matched". The names carry a leading space, so entries must
             ' match exactly.
             npoles = 99
-            Dim dd As String
-            dd = Poles.Text
-            If dd = " KIRA" Then npoles = 2
-            If dd = " FUN" Then npoles = 2
-            If dd = " KBM" Then npoles = 4
-            If dd = " Align250SP" Then npoles = 6
-            If dd = " Align400x" Then npoles = 6
-            If dd = " Align450x" Then npoles = 6
-            If dd = " Align500x" Then npoles = 6
-            If dd = " Align600x" Then npoles = 6
-            If dd = " Align650x" Then npoles = 6
-            If dd = " HK2221" Then npoles = 6
-            If dd = " HK3026-1600" Then npoles = 6
-            If dd = " HK3026-1900" Then npoles = 6
-            If dd = " TANGO" Then npoles = 6
-            If dd = " A40" Then npoles = 8
-            If dd = " A50 ET" Then npoles = 8
-            If dd = " HK3026-1000" Then npoles = 8
-            If dd = " HK3026-1210" Then npoles = 8
-            If dd = " HK4015" Then npoles = 8
-            If dd = " HK4020" Then npoles = 8
-            If dd = " HK4025" Then npoles = 8
-            If dd = " HK4035-xxx" Then npoles = 8
-            If dd = " HK4225" Then npoles = 8
-            If dd = " Align700M" Then npoles = 10
-            If dd = " Align700MX" Then npoles = 10
-            If dd = " PYRO" Then npoles = 10
-            If dd = " HK3026-880" Then npoles = 10
-            If dd = " HK3026-1400" Then npoles = 10
-            If dd = " HKIII 4025" Then npoles = 10
-            If dd = " HK4035-560" Then npoles = 10
-            If dd = " ORBIT 25-08" Then npoles = 10
-            If dd = " ORBIT 30-12" Then npoles = 10
-            If dd = " PYRO xxx" Then npoles = 10
-            If dd = " PYRO 600-11" Then npoles = 10
-            If dd = " PYRO 600-12" Then npoles = 10
-            If dd = " PYRO 650" Then npoles = 10
-            If dd = " PYRO 700" Then npoles = 10
-            If dd = " KORA" Then npoles = 14
-            If dd = " KORATOP" Then npoles = 14
-            If dd = " PYRO 600-8" Then npoles = 14
-            If dd = " PYRO 600-9" Then npoles = 14
-            If dd = " DANCER" Then npoles = 16
+            Dim motorname As String
+            motorname = Poles.Text
+            If motorname = " KIRA" Then npoles = 2
+            If motorname = " FUN" Then npoles = 2
+            If motorname = " KBM" Then npoles = 4
+            If motorname = " Align250SP" Then npoles = 6
+            If motorname = " Align400x" Then npoles = 6
+            If motorname = " Align450x" Then npoles = 6
+            If motorname = " Align500x" Then npoles = 6
+            If motorname = " Align600x" Then npoles = 6
+            If motorname = " Align650x" Then npoles = 6
+            If motorname = " HK2221" Then npoles = 6
+            If motorname = " HK3026-1600" Then npoles = 6
+            If motorname = " HK3026-1900" Then npoles = 6
+            If motorname = " TANGO" Then npoles = 6
+            If motorname = " A40" Then npoles = 8
+            If motorname = " A50 ET" Then npoles = 8
+            If motorname = " HK3026-1000" Then npoles = 8
+            If motorname = " HK3026-1210" Then npoles = 8
+            If motorname = " HK4015" Then npoles = 8
+            If motorname = " HK4020" Then npoles = 8
+            If motorname = " HK4025" Then npoles = 8
+            If motorname = " HK4035-xxx" Then npoles = 8
+            If motorname = " HK4225" Then npoles = 8
+            If motorname = " Align700M" Then npoles = 10
+            If motorname = " Align700MX" Then npoles = 10
+            If motorname = " PYRO" Then npoles = 10
+            If motorname = " HK3026-880" Then npoles = 10
+            If motorname = " HK3026-1400" Then npoles = 10
+            If motorname = " HKIII 4025" Then npoles = 10
+            If motorname = " HK4035-560" Then npoles = 10
+            If motorname = " ORBIT 25-08" Then npoles = 10
+            If motorname = " ORBIT 30-12" Then npoles = 10
+            If motorname = " PYRO xxx" Then npoles = 10
+            If motorname = " PYRO 600-11" Then npoles = 10
+            If motorname = " PYRO 600-12" Then npoles = 10
+            If motorname = " PYRO 650" Then npoles = 10
+            If motorname = " PYRO 700" Then npoles = 10
+            If motorname = " KORA" Then npoles = 14
+            If motorname = " KORATOP" Then npoles = 14
+            If motorname = " PYRO 600-8" Then npoles = 14
+            If motorname = " PYRO 600-9" Then npoles = 14
+            If motorname = " DANCER" Then npoles = 16
 
             ' An unlisted entry is taken as the pole count itself, for example a typed "12".
             If npoles = 99 Then npoles = Poles.Text

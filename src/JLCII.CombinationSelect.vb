@@ -6,7 +6,6 @@ Partial Public Class JLCII
     Inherits System.Windows.Forms.Form
 
     Private Sub JLog2select_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles JLog2select.SelectedIndexChanged
-        Dim jlnr As String
         If Not readCT Then
             ' The reset runs only for a user change away from a real combination. CT = 99 means
             ' nothing is set yet. The two placeholder entries never trigger it, which is what
@@ -77,8 +76,7 @@ Partial Public Class JLCII
         ' need them.
         pitotmsg = False : pCT = 0 : Mopto.Visible = False : AC3 = False : platinum = False
 
-        jlnr = JLog2select.Text
-        Select Case jlnr
+        Select Case JLog2select.Text
 
             Case "--------------------"
                 JLog2select.Text = "none selected"

@@ -2,10 +2,9 @@ Partial Public Class JLCII
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This runs when the BackColor of ClearAlarms changes, not on a value change. It never writes
-    ''' the limit fields or the limit controls.
+    ''' It never writes the limit fields or the limit controls.
     ''' </summary>
-    Private Sub ClearAlarms_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearAlarms.BackColorChanged
+    Private Sub ClearAlarms_BackColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearAlarms.BackColorChanged
         If selb4() = True Then Exit Sub
         ' Continues only when every listed value is already cleared. The temperature values use
         ' <>, so a negative threshold such as extt3 = -10 also stops it. capalim, voltagelimit0,

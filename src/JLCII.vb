@@ -81,33 +81,17 @@ Partial Public Class JLCII
     Friend WithEvents HVv3Button As System.Windows.Forms.Button
     Friend WithEvents HVv3Label As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' These codes are compile-time Integer constants. Every value must stay distinct, because code
-    ''' that switches on them cannot tell two equal codes apart.
-    ''' </summary>
     Private Const M322 As Integer = 0
     Private Const M322V As Integer = 1
     Private Const M322BID As Integer = 2
     Private Const M322B As Integer = 3
     Private Const M322BV As Integer = 4
     Private Const M322A As Integer = 5
-    ''' <summary>
-    ''' M322AP2 is declared before M322AV but has the higher value. The numbering follows the values
-    ''' 0 to 8, not the order of the lines, so a new code must not reuse 6 or 7.
-    ''' </summary>
     Private Const M322AP2 As Integer = 7
     Private Const M322AV As Integer = 6
     Private Const M322AVP1 As Integer = 8
-    ''' <summary>
-    ''' These codes start at 100, leaving a gap above 8. A code added to the 0-based group must stay
-    ''' below 100 to avoid colliding with MD322.
-    ''' </summary>
     Private Const MD322 As Integer = 100
     Private Const MD322V As Integer = 101
-    ''' <summary>
-    ''' 254 and 255 are the two highest values a Byte can hold. All constants here fit in 0..255, so
-    ''' they survive a conversion to Byte unchanged.
-    ''' </summary>
     Private Const JBTL As Integer = 254
     Private Const SDmeas As Integer = 255
 
